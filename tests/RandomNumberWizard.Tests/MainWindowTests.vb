@@ -1,0 +1,132 @@
+' The main window's jobs, driven through the real Main form as the program opens it.
+<Collection("Windows")>
+Public Class MainWindowTests
+    Implements IDisposable
+
+    Private ReadOnly Window As New Main
+
+    Public Sub New()
+        Window.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Window.Dispose()
+    End Sub
+
+    Private Sub Enter(ByVal low As String, ByVal high As String, ByVal amount As String)
+        Window.Low.Text = low
+        Window.High.Text = high
+        Window.Amount.Text = amount
+    End Sub
+
+    Private Function Generated() As Integer()
+        Window.Generate.PerformClick()
+        Return Window.Results.Lines.Select(Function(line) CInt(line)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub StartOpensTheMainWindow()
+        Assert.Equal("Random Number Wizard", Window.Text)
+        Assert.Equal({"&File", "&Edit", "&Help"}, Window.MenuStrip.Items.Cast(Of ToolStripItem).Select(Function(item) item.Text))
+        Assert.True(Window.Generate.Visible)
+        Assert.StartsWith("Num Lock:", Window.NumLock.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AllowDuplicatesDrawsTheAmountInsideTheRange()
+        Enter("5", "10", "4")
+        Dim numbers = Generated()
+        Assert.Equal(4, numbers.Length)
+        Assert.All(numbers, Sub(n) Assert.InRange(n, 5, 10))
+        Assert.Equal(0, Window.StatusProgress.Value)
+    End Sub
+
+    <Fact>
+    Public Sub ExcludeDuplicatesDrawsEveryNumberOnce()
+        Window.ExcludeDuplicates.Checked = True
+        Enter("1", "5", "5")
+        Assert.Equal({1, 2, 3, 4, 5}, Generated().OrderBy(Function(n) n))
+    End Sub
+
+    <Theory>
+    <InlineData("3", False)>
+    <InlineData("5", True)>
+    Public Sub ExcludeDuplicatesRefusesARangeSmallerThanTheAmount(ByVal high As String, ByVal excluding As Boolean)
+        Window.ExcludeDuplicates.Checked = True
+        Window.ExcludeNumbers.Checked = excluding
+        Window.Exclude.Text = "2" & vbCrLf & "3"
+        Enter("1", high, "4")
+        Assert.Empty(Generated())
+        Assert.Equal("Range too small to proceed without generating duplicate numbers.", Window.EntryError.GetError(Window.High))
+    End Sub
+
+    <Fact>
+    Public Sub ExcludedNumbersNeverAppear()
+        Assert.False(Window.Exclude.Enabled)
+        Window.ExcludeNumbers.Checked = True
+        Assert.True(Window.Exclude.Enabled)
+        Window.Exclude.Text = "2" & vbCrLf & "4"
+        Window.ExcludeDuplicates.Checked = True
+        Enter("1", "5", "3")
+        Assert.Equal({1, 3, 5}, Generated().OrderBy(Function(n) n))
+    End Sub
+
+    <Fact>
+    Public Sub AnExcludedLineThatIsNotANumberIsMarked()
+        Window.ExcludeNumbers.Checked = True
+        Window.Exclude.Text = "2" & vbCrLf & "two"
+        Enter("1", "5", "3")
+        Assert.Empty(Generated())
+        Assert.Equal("Numerical values are the only valid characters.", Window.EntryError.GetError(Window.Exclude))
+    End Sub
+
+    <Theory>
+    <InlineData("Low")>
+    <InlineData("High")>
+    <InlineData("Amount")>
+    Public Sub EntryChecksMarkTheField(ByVal name As String)
+        Dim field = Window.Specifications.Controls(name)
+        Enter("1", "9", "3")
+        field.Text = "x"
+        Assert.Equal("Numerical values are the only valid characters.", Window.EntryError.GetError(field))
+        field.Text = ""
+        Assert.Empty(Generated())
+        Assert.Equal("Required input information missing.", Window.EntryError.GetError(field))
+    End Sub
+
+    <Fact>
+    Public Sub LowNotBelowHighIsMarkedOnHigh()
+        Enter("7", "7", "1")
+        Assert.Empty(Generated())
+        Assert.Equal("Low value is greater than the high value.", Window.EntryError.GetError(Window.High))
+    End Sub
+
+    <Fact>
+    Public Sub CopyAndPasteUseTheFocusedBox()
+        Window.Low.Text = "12345"
+        Window.ActiveControl = Window.Low
+        Window.Low.Select(1, 3)
+        Window.CopyToolStripMenuItem.PerformClick()
+        Assert.Equal("234", Clipboard.GetText())
+        Window.ActiveControl = Window.Amount
+        Window.PasteToolStripMenuItem.PerformClick()
+        Assert.Equal("234", Window.Amount.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheProgram()
+        Window.ExitToolStripMenuItem.PerformClick()
+        Assert.True(Window.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub HelpAboutShowsVersionCopyrightAndDescription()
+        Window.AboutRandomNumberWizardToolStripMenuItem.PerformClick()
+        Dim about = Application.OpenForms.OfType(Of About).Single()
+        Assert.Equal("Version 1.0.0", about.ProgramVersion.Text)
+        Assert.Equal("Copyright © 2026 Galdavel", about.ProgramCopyright.Text)
+        Assert.NotEmpty(about.Label1.Text)
+        about.AboutOK.PerformClick()
+        Assert.True(about.IsDisposed)
+    End Sub
+End Class
