@@ -40,6 +40,7 @@ Public Class Main
         If UpdateCheckDisp = 0 Then
             Dim UpdateCheck As New UpdateCheck
             UpdateCheck.Show()
+            UpdateCheckDisp = 1
         End If
     End Sub
 
@@ -48,6 +49,7 @@ Public Class Main
         If AboutDisp = 0 Then
             Dim About As New About
             About.Show()
+            AboutDisp = 1
         End If
     End Sub
 

@@ -120,6 +120,20 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub AboutAndUpdateOpenOneWindowAtATime()
+        For Each menu In {Window.AboutRandomNumberWizardToolStripMenuItem, Window.CheckForUpdatesToolStripMenuItem}
+            menu.PerformClick()
+            menu.PerformClick()
+            Dim opened = Application.OpenForms.Cast(Of Form).Single(Function(form) form IsNot Window)
+            opened.Close()
+            menu.PerformClick()
+            Dim reopened = Application.OpenForms.Cast(Of Form).Single(Function(form) form IsNot Window)
+            Assert.NotSame(opened, reopened)
+            reopened.Close()
+        Next
+    End Sub
+
+    <Fact>
     Public Sub HelpAboutShowsVersionCopyrightAndDescription()
         Window.AboutRandomNumberWizardToolStripMenuItem.PerformClick()
         Dim about = Application.OpenForms.OfType(Of About).Single()
