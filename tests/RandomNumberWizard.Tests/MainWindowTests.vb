@@ -33,6 +33,14 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub TheUsersGuideIsInTheStartFolderWithBothTopics()
+        Assert.Equal(RnWizardGuide, Window.HelpProvider.HelpNamespace)
+        Dim guide = IO.File.ReadAllText(RnWizardGuide, Text.Encoding.ASCII)
+        Assert.Contains("generating.html", guide)
+        Assert.Contains("userinterface.html", guide)
+    End Sub
+
+    <Fact>
     Public Sub AllowDuplicatesDrawsTheAmountInsideTheRange()
         Enter("5", "10", "4")
         Dim numbers = Generated()
