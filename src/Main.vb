@@ -7,6 +7,7 @@ Public Class Main
         RnWizardDirectory = IO.Directory.GetCurrentDirectory
         RnWizardGuide = RnWizardDirectory + "\" + "RNWizardUG.chm"
         HelpProvider.HelpNamespace = RnWizardGuide
+        Randomize() ' seeds Rnd from the clock, so each start draws a new sequence
         CheckNumLock()
 
     End Sub
