@@ -175,6 +175,12 @@ Public Class Main
                 EntryError.SetError(High, "Range too small to proceed without generating duplicate numbers.")
                 Exit Sub
             End If
+
+            ' Even with duplicates allowed, at least one number in the range must be left to draw.
+            If RandomHigh - RandomLow + 1 <= ExcludeNumber.Distinct().Count(Function(n) n >= RandomLow And n <= RandomHigh) Then
+                EntryError.SetError(High, "Every number in the range is excluded.")
+                Exit Sub
+            End If
         End If
 
         '***************************************************************************

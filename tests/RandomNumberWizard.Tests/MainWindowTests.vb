@@ -69,6 +69,15 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub AllowDuplicatesRefusesARangeWhollyExcluded()
+        Window.ExcludeNumbers.Checked = True
+        Window.Exclude.Text = "1" & vbCrLf & "2" & vbCrLf & "2"
+        Enter("1", "2", "1")
+        Assert.Empty(Generated())
+        Assert.Equal("Every number in the range is excluded.", Window.EntryError.GetError(Window.High))
+    End Sub
+
+    <Fact>
     Public Sub ExcludedNumbersNeverAppear()
         Assert.False(Window.Exclude.Enabled)
         Window.ExcludeNumbers.Checked = True
