@@ -141,6 +141,11 @@ Public Class Main
             Exit Sub
         End If
 
+        ' A marked entry was not converted and its variable holds an old value, so nothing is drawn.
+        ' High's other marks are rechecked below.
+        If EntryError.GetError(Low) <> "" Or EntryError.GetError(Amount) <> "" Then Exit Sub
+        If EntryError.GetError(High) = "Numerical values are the only valid characters." Then Exit Sub
+
         ' Low may not be greater than or equal to High
         If RandomLow >= RandomHigh Then
             EntryError.SetError(High, "Low value is greater than the high value.")

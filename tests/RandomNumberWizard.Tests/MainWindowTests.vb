@@ -106,6 +106,7 @@ Public Class MainWindowTests
         Enter("1", "9", "3")
         field.Text = "x"
         Assert.Equal("Numerical values are the only valid characters.", Window.EntryError.GetError(field))
+        Assert.Empty(Generated())
         field.Text = ""
         Assert.Empty(Generated())
         Assert.Equal("Required input information missing.", Window.EntryError.GetError(field))
