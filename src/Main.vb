@@ -95,6 +95,11 @@ Public Class Main
             Exit Sub
         End Try
 
+        If GenerationAmount < 0 Then
+            EntryError.SetError(Amount, "The amount may not be negative.")
+            Exit Sub
+        End If
+
         ' This resets any earlier results. Generate_Click relies on the array holding exactly
         ' GenerationAmount entries.
         ReDim RandomNumbers(GenerationAmount - 1)

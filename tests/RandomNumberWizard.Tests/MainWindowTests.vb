@@ -113,6 +113,13 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub ANegativeAmountIsMarked()
+        Enter("1", "9", "-1")
+        Assert.Equal("The amount may not be negative.", Window.EntryError.GetError(Window.Amount))
+        Assert.Empty(Generated())
+    End Sub
+
+    <Fact>
     Public Sub LowNotBelowHighIsMarkedOnHigh()
         Enter("7", "7", "1")
         Assert.Empty(Generated())
