@@ -18,8 +18,9 @@ Public Class Main
     End Sub
 
     Private Sub CopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem.Click
-        ' Only the selected part of the focused control is copied.
-        Dim tb As TextBox = ActiveControl
+        ' Only the selected part of the focused text box is copied; other controls have none.
+        Dim tb As TextBox = TryCast(ActiveControl, TextBox)
+        If tb Is Nothing Then Exit Sub
         Dim selectedText As String = tb.SelectedText 'identifies selected text
         Clipboard.SetDataObject(selectedText)
     End Sub
@@ -28,8 +29,11 @@ Public Class Main
         'enables user to paste the text in the clipboard in the chosen location
         Dim MyData As IDataObject
         MyData = Clipboard.GetDataObject()
-        ' This replaces the whole text of the focused control rather than inserting at the caret.
-        Me.ActiveControl.Text = MyData.GetData(DataFormats.Text)
+        ' This replaces the whole text of the focused text box rather than inserting at the caret.
+        ' Other controls and the read-only results keep their text.
+        If TypeOf Me.ActiveControl Is TextBox AndAlso Not CType(Me.ActiveControl, TextBox).ReadOnly Then
+            Me.ActiveControl.Text = MyData.GetData(DataFormats.Text)
+        End If
     End Sub
 
     Private Sub UsersGuideToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UsersGuideToolStripMenuItem.Click

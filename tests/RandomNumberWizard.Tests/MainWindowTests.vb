@@ -139,6 +139,21 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub CopyAndPasteLeaveOtherControlsAlone()
+        Clipboard.SetText("7")
+        Window.ActiveControl = Window.ExcludeNumbers
+        Window.CopyToolStripMenuItem.PerformClick()
+        Assert.Equal("7", Clipboard.GetText())
+        Window.Results.Text = "3"
+        For Each control As Control In {Window.ExcludeNumbers, Window.Results}
+            Dim text = control.Text
+            Window.ActiveControl = control
+            Window.PasteToolStripMenuItem.PerformClick()
+            Assert.Equal(text, control.Text)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub ExitClosesTheProgram()
         Window.ExitToolStripMenuItem.PerformClick()
         Assert.True(Window.IsDisposed)
