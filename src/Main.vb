@@ -208,8 +208,9 @@ CheckDone:
             k = 0
             ' Rnd returns a value from 0 up to but not including 1, so Int gives a whole number
             ' from Low to High inclusive. For example, Low 5 and High 10 with Rnd 0.99 gives Int(6
-            ' * 0.99 + 5) = Int(10.94) = 10.
-            RandomNumber = Int((RandomHigh - RandomLow + 1) * Rnd() + RandomLow)
+            ' * 0.99 + 5) = Int(10.94) = 10. The sum is taken as a Double, since a Single rounds
+            ' values just under High + 1 up to High + 1.
+            RandomNumber = Int((RandomHigh - RandomLow + 1) * CDbl(Rnd()) + RandomLow)
 
             ' Check for Duplicates
             If i <> 0 And ExcludeDuplicates.Checked = True Then

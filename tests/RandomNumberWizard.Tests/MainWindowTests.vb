@@ -40,13 +40,31 @@ Public Class MainWindowTests
         Assert.Contains("userinterface.html", guide)
     End Sub
 
-    <Fact>
-    Public Sub AllowDuplicatesDrawsTheAmountInsideTheRange()
-        Enter("5", "10", "4")
+    <Theory>
+    <InlineData(5, 10, 4)>
+    <InlineData(10000000, 10000010, 300)>
+    Public Sub AllowDuplicatesDrawsTheAmountInsideTheRange(ByVal low As Integer, ByVal high As Integer, ByVal amount As Integer)
+        Enter(low, high, amount)
         Dim numbers = Generated()
-        Assert.Equal(4, numbers.Length)
-        Assert.All(numbers, Sub(n) Assert.InRange(n, 5, 10))
+        Assert.Equal(amount, numbers.Length)
+        Assert.All(numbers, Sub(n) Assert.InRange(n, low, high))
         Assert.Equal(0, Window.StatusProgress.Value)
+    End Sub
+
+    <Fact>
+    Public Sub EachStartDrawsAnotherSequence()
+        Dim draws As New List(Of String)
+        For Each start In {1, 2}
+            Rnd(-1) : Randomize(1) ' the generator in the same state before each start
+            Threading.Thread.Sleep(100)
+            Using started As New Main
+                started.Show()
+                started.Low.Text = "1" : started.High.Text = "1000000" : started.Amount.Text = "5"
+                started.Generate.PerformClick()
+                draws.Add(started.Results.Text)
+            End Using
+        Next
+        Assert.NotEqual(draws(0), draws(1))
     End Sub
 
     <Fact>
