@@ -5,7 +5,7 @@ Public Class About
 
         'Determine Program Version from the Product Version String
         Dim DotPosition As Integer = Application.ProductVersion.LastIndexOfAny(".")
-        ProgramVersion.Text = "Version " & Application.ProductVersion.Remove(DotPosition, 2)
+        ProgramVersion.Text = "Version " & Application.ProductVersion.Remove(DotPosition)
 
         ProgramCopyright.Text = My.Application.Info.Copyright & " " & Application.CompanyName
     End Sub

@@ -30,7 +30,7 @@ Public Class UpdateCheck
         i = Application.ProductVersion.LastIndexOfAny(".")
 
         'remove SPK from version number
-        Dim InstalledVersion As String = Application.ProductVersion.Remove(i, 2)
+        Dim InstalledVersion As String = Application.ProductVersion.Remove(i)
 
         'load stuff
         Me.InstalledVersion_Label.Text = "Installed Version:  " & InstalledVersion
