@@ -3,8 +3,8 @@ Public Class Main
     '****** Form Load Procedure *******
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' The guide is looked for in the working directory.
-        RnWizardDirectory = IO.Directory.GetCurrentDirectory
+        ' The guide is looked for in the program's folder.
+        RnWizardDirectory = My.Application.Info.DirectoryPath
         RnWizardGuide = RnWizardDirectory + "\" + "RNWizardUG.chm"
         HelpProvider.HelpNamespace = RnWizardGuide
         Randomize() ' seeds Rnd from the clock, so each start draws a new sequence
