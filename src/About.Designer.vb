@@ -48,7 +48,7 @@ Partial Class About
         '
         'Background
         '
-        Me.Background.Blend = New VbPowerPack.BlendFill(CType(2, VbPowerPack.BlendStyle), System.Drawing.SystemColors.InactiveCaption, System.Drawing.SystemColors.Window)
+        Me.Background.Blend = New VbPowerPack.BlendFill(VbPowerPack.BlendStyle.ForwardDiagonal, System.Drawing.SystemColors.InactiveCaption, System.Drawing.SystemColors.Window)
         Me.Background.Controls.Add(Me.ProgramDescription_Label)
         Me.Background.Controls.Add(Me.ProgramWebsite)
         Me.Background.Controls.Add(Me.Label1)

@@ -96,7 +96,7 @@ Partial Class Main
         '
         'Background
         '
-        Me.Background.Blend = New VbPowerPack.BlendFill(CType(2, VbPowerPack.BlendStyle), System.Drawing.SystemColors.InactiveCaption, System.Drawing.SystemColors.Window)
+        Me.Background.Blend = New VbPowerPack.BlendFill(VbPowerPack.BlendStyle.ForwardDiagonal, System.Drawing.SystemColors.InactiveCaption, System.Drawing.SystemColors.Window)
         Me.Background.Controls.Add(Me.StatusBar)
         Me.Background.Controls.Add(Me.Label1)
         Me.Background.Controls.Add(Me.Results)
