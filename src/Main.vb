@@ -73,7 +73,7 @@ Public Class Main
         Try
             ' If conversion fails, RandomLow keeps its previous value and only the error icon
             ' marks the entry.
-            RandomLow = (Low.Text)  ' Converts Text Box entry to numerical value
+            RandomLow = Low.Text  ' Converts Text Box entry to numerical value
         Catch ex As Exception
             EntryError.SetError(Low, "Numerical values are the only valid characters.")
         End Try
@@ -83,7 +83,7 @@ Public Class Main
         ' High must = a number
         EntryError.SetError(High, "")
         Try
-            RandomHigh = (High.Text)  ' Converts Text Box entry to numerical value
+            RandomHigh = High.Text  ' Converts Text Box entry to numerical value
         Catch ex As Exception
             EntryError.SetError(High, "Numerical values are the only valid characters.")
         End Try
@@ -93,7 +93,7 @@ Public Class Main
         ' Amount must = a number
         EntryError.SetError(Amount, "")
         Try
-            GenerationAmount = (Amount.Text)  ' Converts Text Box entry to numerical value
+            GenerationAmount = Amount.Text  ' Converts Text Box entry to numerical value
         Catch ex As Exception
             EntryError.SetError(Amount, "Numerical values are the only valid characters.")
             Exit Sub
@@ -177,7 +177,7 @@ Public Class Main
 
             For i = 0 To ExcludeEnd - 1
                 Try
-                    ExcludeNumber(i) = (Exclude.Lines(i))  ' Converts Text Box entry to numerical value
+                    ExcludeNumber(i) = Exclude.Lines(i)  ' Converts Text Box entry to numerical value
                 Catch ex As Exception
                     EntryError.SetError(Exclude, "Numerical values are the only valid characters.")
                     Exit Sub
