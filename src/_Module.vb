@@ -20,10 +20,10 @@ Module _Module
     Public UpdateCheckDisp As Integer 'Update window
 
     'variables to control for/next/while loops
-    Public i As Integer
     ''' <summary>
-    ''' i above is also overwritten by UpdateCheck as a scratch index.
+    ''' Also overwritten by UpdateCheck as a scratch index.
     ''' </summary>
+    Public i As Integer
     Public j As Integer
     Public k As Integer 'do not use in a loop
 
